@@ -10,6 +10,10 @@ Public Class Form1Tests
         Return form
     End Function
 
+    Private Shared Function OpenSlots(form As Form1) As Boolean()
+        Return {form.ComboBox1.Enabled, form.ComboBox2.Enabled, form.ComboBox3.Enabled, form.ComboBox4.Enabled}
+    End Function
+
     ''' <summary>
     ''' Checks option k (none when k is 0), picks the bonuses in slots 1 onwards, types the count
     ''' and clicks "Рассчитать". Returns attack, defense, initiative, magic resistance, speed,
@@ -34,7 +38,7 @@ Public Class Form1Tests
         Using form = Shown()
             Assert.Contains("Рассчитать", form.TextBox9.Text)
             Assert.NotNull(form.PictureBox8.BackgroundImage)
-            Assert.Equal({True, False, False, False}, {form.ComboBox1.Enabled, form.ComboBox2.Enabled, form.ComboBox3.Enabled, form.ComboBox4.Enabled})
+            Assert.Equal({True, False, False, False}, OpenSlots(form))
         End Using
     End Sub
 
@@ -44,7 +48,7 @@ Public Class Form1Tests
             Dim options = {form.RadioButton1, form.RadioButton2, form.RadioButton3, form.RadioButton4}
             For Each k In {4, 1, 3, 2}
                 options(k - 1).Checked = True
-                Assert.Equal({True, k >= 2, k >= 3, k >= 4}, {form.ComboBox1.Enabled, form.ComboBox2.Enabled, form.ComboBox3.Enabled, form.ComboBox4.Enabled})
+                Assert.Equal({True, k >= 2, k >= 3, k >= 4}, OpenSlots(form))
             Next
         End Using
     End Sub
