@@ -13,9 +13,10 @@ Friend Class Form1
         ' Integer locals start at 0, so in every slot only the stats set by its chosen bonus are
         ' non-zero. The sums below rely on that.
         Dim attack1, attack2, attack3, attack4, defense1, defense2, defense3, defense4, speed1, speed2, speed3, speed4, health1, health2, health3, health4, magicRes1, magicRes2, magicRes3, magicRes4, initiative1, initiative2, initiative3, initiative4, attackSum, defenseSum, initiativeSum, magicResSum, speedSum, healthSum As Integer
-        ' The text is converted implicitly. Empty or non-numeric text raises InvalidCastException,
-        ' which nothing here catches, and fractional text is rounded to a whole number.
-        Dim count As Integer = TextBox1.Text
+        ' The text is converted implicitly, and fractional text is rounded to a whole number. Empty
+        ' or non-numeric text leaves the count at 0, which the correction below raises to 1.
+        Dim count As Integer
+        If IsNumeric(TextBox1.Text) Then count = TextBox1.Text
 
         ' Outputs are zeroed first so that when no slot-count option is checked, as at start-up,
         ' the boxes show 0 rather than the previous result.
@@ -196,7 +197,9 @@ Friend Class Form1
         End If
 
         'ВЫБОР КОМБИНАЦИЙ В "ЗАЩИТЕ" 2 СЛОТЫ
-        If ComboBox2.Items(0) = ComboBox2.SelectedItem Then
+        If Not ComboBox2.Enabled Then
+            ' A closed slot is not read: its choice sets no stat and no error text.
+        ElseIf ComboBox2.Items(0) = ComboBox2.SelectedItem Then
             ' Same table as slot 1. All four chains and all four designer lists must be changed
             ' together, or the slots will price the same choice differently.
             Label10.Text = "Исходные данные заданы некорректно"
@@ -333,7 +336,8 @@ Friend Class Form1
 
 
         'ВЫБОР КОМБИНАЦИЙ В "ЗАЩИТЕ" 3 СЛОТЫ
-        If ComboBox3.Items(0) = ComboBox3.SelectedItem Then
+        If Not ComboBox3.Enabled Then
+        ElseIf ComboBox3.Items(0) = ComboBox3.SelectedItem Then
             Label10.Text = "Исходные данные заданы некорректно"
         ElseIf ComboBox3.Items(1) = ComboBox3.SelectedItem Then
             defense3 = 1
@@ -468,7 +472,8 @@ Friend Class Form1
 
         'ВЫБОР КОМБИНАЦИЙ В "ЗАЩИТЕ" 4 СЛОТЫ
 
-        If ComboBox4.Items(0) = ComboBox4.SelectedItem Then
+        If Not ComboBox4.Enabled Then
+        ElseIf ComboBox4.Items(0) = ComboBox4.SelectedItem Then
             ' ComboBox4's list differs only in the text of entry 20, which is still handled as a
             ' separator here.
             Label10.Text = "Исходные данные заданы некорректно"

@@ -71,9 +71,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CountOutsideOneToThirtyIsWrittenBackAndUsed()
+    Public Sub CountOutsideOneToThirtyOrNotANumberIsWrittenBackAndUsed()
         Using form = Shown()
             Assert.Equal("3", Calculate(form, 1, "0", "Здоровье  +3")(5))
+            Assert.Equal("1", form.TextBox1.Text)
+            Assert.Equal("3", Calculate(form, 1, "abc", "Здоровье  +3")(5))
             Assert.Equal("1", form.TextBox1.Text)
             Assert.Equal("90", Calculate(form, 1, "50", "Здоровье  +3")(5))
             Assert.Equal("30", form.TextBox1.Text)
