@@ -678,7 +678,7 @@ Friend Class Form1
             healthSum = 4 * count * health1 + 4 * count * health2 + 4 * count * health3 + 4 * count * health4
             TextBox7.Text = healthSum
             TextBox8.Text = 180 * (attackSum + defenseSum) + 360 * (initiativeSum + magicResSum + speedSum + healthSum)
-    End If
+        End If
 
     End Sub
 
